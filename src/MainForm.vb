@@ -1,0 +1,17 @@
+Option Strict Off
+Option Explicit On
+Friend Class MainForm
+	Inherits System.Windows.Forms.Form
+	
+	' The board as New Board last handed it back.
+	Private xVal As Short
+	Private yVal As Short
+	Private minesVal As Short
+	
+	Private Sub newBoardButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles newBoardButton.Click
+		
+		DimensionsForm.changeDimensions(xVal, yVal, minesVal)
+		boardLabel.Text = xVal & " x " & yVal & ", " & minesVal & "% mines"
+		
+	End Sub
+End Class
