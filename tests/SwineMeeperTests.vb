@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' Forms live on one thread.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
