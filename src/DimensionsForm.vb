@@ -7,8 +7,10 @@ Friend Class DimensionsForm
 	
 	Sub changeDimensions(ByRef xVal As Short, ByRef yVal As Short, ByRef minesVal As Short)
 		
-		' Modal, so the boxes are read only after the form is hidden or closed.
+		' Modal, so the boxes are read only once OK has checked them and hidden the form; closed with
+		' its close box, it leaves the values as they were.
 		VB6.ShowForm(Me, 1, Nothing)
+		If Me.DialogResult <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 		' Val's Double narrows to Short under Option Strict Off, so "12.7" becomes 13.
 		xVal = Val(TextBoxX.Text)
 		yVal = Val(TextBoxY.Text)
@@ -72,6 +74,7 @@ Friend Class DimensionsForm
 		' Hiding ends the modal show in changeDimensions; any error leaves the dialog open for
 		' correction.
 		If displayError = False Then
+			Me.DialogResult = System.Windows.Forms.DialogResult.OK
 			Me.Hide()
 		End If
 		

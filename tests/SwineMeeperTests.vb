@@ -5,9 +5,9 @@ Public Class SwineMeeperTests
 	
 	''' <summary>
 	''' Runs show while a timer answers the New Board dialog: each answer (X, Y, % mines) is typed into
-	''' the boxes and OK pressed. The log holds the boxes as the dialog shows them before each press and
-	''' the text of each "Error in input" warning, which is closed. A dialog still open when the answers
-	''' run out is hidden.
+	''' the boxes and OK pressed; an answer of Nothing closes the dialog with its close box instead. The
+	''' log holds the boxes as the dialog shows them before each answer and the text of each "Error in
+	''' input" warning, which is closed. A dialog still open when the answers run out is hidden.
 	''' </summary>
 	Private Shared Function Answer(ByVal show As Action, ByVal ParamArray answers As String()()) As String()
 		Dim log As New List(Of String)
@@ -29,6 +29,11 @@ Public Class SwineMeeperTests
 						Return
 					End If
 					log.Add(String.Join(" ", dialog.TextBoxX.Text, dialog.TextBoxY.Text, dialog.TextBoxMines.Text))
+					If answers(pressed) Is Nothing Then
+						pressed += 1
+						dialog.Close()
+						Return
+					End If
 					dialog.TextBoxX.Text = answers(pressed)(0)
 					dialog.TextBoxY.Text = answers(pressed)(1)
 					dialog.TextBoxMines.Text = answers(pressed)(2)
@@ -64,16 +69,18 @@ Public Class SwineMeeperTests
 	End Sub
 	
 	<Fact>
-	Public Sub NewBoardShowsWhatTheDialogHandsBackAndReopensWithIt()
+	Public Sub NewBoardShowsWhatTheDialogHandsBackUnlessClosedAndReopensWithIt()
 		Using window As New MainForm
 			window.Show()
 			Dim log = Answer(
 				Sub()
 					window.newBoardButton.PerformClick()
+					Assert.Equal("10 x 10, 10% mines", window.boardLabel.Text)
+					window.newBoardButton.PerformClick()
 					Assert.Equal("13 x 15, 20% mines", window.boardLabel.Text)
 					window.newBoardButton.PerformClick()
-				End Sub, {"12.7", "15", "20"}, {"30", "10", "1"})
-			Assert.Equal(New String() {"10 10 10", "12.7 15 20"}, log)
+				End Sub, {"99999", "10", "10"}, Nothing, {"12.7", "15", "20"}, {"30", "10", "1"})
+			Assert.Equal(New String() {"10 10 10", "X Value must be between 10 and 30", "99999 10 10", "99999 10 10", "12.7 15 20"}, log)
 			Assert.Equal("30 x 10, 1% mines", window.boardLabel.Text)
 		End Using
 	End Sub
